@@ -55,6 +55,13 @@ Public Class SqlServer
         _cm.ExecuteNonQuery()
     End Sub
 
+    Public Sub Execute(ByVal query As String, ByVal parameters() As SqlParameter)
+        _cm.Parameters.Clear()
+        _cm.Parameters.AddRange(parameters)
+        Execute(query)
+        _cm.Parameters.Clear()
+    End Sub
+
     ''' <summary>
     ''' Each call overwrites the shared command's text.
     ''' </summary>
