@@ -86,27 +86,17 @@ Public Class SQLDestino
             BeginTran()
             Try
                 Dim columnas As New List(Of String)
-                Dim nombres As New List(Of String)
-                Dim parametros As New List(Of String)
                 For Each columna As DataColumn In GetDataTable("SELECT * FROM [" & tablaDestino & "] WHERE 1 = 0").Columns
-                    If tabla.Columns.Contains(columna.ColumnName) Then
-                        columnas.Add(columna.ColumnName)
-                        nombres.Add("[" & columna.ColumnName & "]")
-                        parametros.Add("@p" & parametros.Count)
-                    End If
+                    If tabla.Columns.Contains(columna.ColumnName) Then columnas.Add(columna.ColumnName)
                 Next
-                Dim txtSQL As String = "INSERT INTO [" & tablaDestino & "] (" & String.Join(", ", nombres) & _
-                                       ") VALUES (" & String.Join(", ", parametros) & ")"
+                Dim txtSQL As String = "INSERT INTO [" & tablaDestino & "] ([" & String.Join("], [", columnas) & _
+                                       "]) VALUES (" & String.Join(", ", columnas.Select(Function(c, i) "@p" & i)) & ")"
 
                 _pgb.Minimum = 0
                 _pgb.Value = 0
                 _pgb.Maximum = filas.Length
                 For Each fila As DataRow In filas
-                    Dim valores As New List(Of SqlParameter)
-                    For Each columna As String In columnas
-                        valores.Add(New SqlParameter(parametros(valores.Count), fila(columna)))
-                    Next
-                    Execute(txtSQL, valores.ToArray())
+                    Execute(txtSQL, columnas.Select(Function(c, i) New SqlParameter("@p" & i, fila(c))).ToArray())
                     _pgb.Value += 1
                 Next
                 CommitTran()
