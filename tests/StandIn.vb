@@ -12,9 +12,6 @@ Imports System.Net.Sockets
 Public Class StandIn
     Implements IDisposable
 
-    ' Every source table has the same columns; codigo starts with the table's name.
-    Public Shared ReadOnly TablasOrigen As String() = {"Lineas", "Cuentas", "Articulos", "Zonas", "Categorias", "Vendedores", "Listas", "Transportes", "ListasArticulos"}
-
     Public ReadOnly Puerto As Integer
     Private ReadOnly _datos As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     Private ReadOnly _proceso As Process
@@ -35,10 +32,9 @@ Public Class StandIn
         ' Its first line comes once it listens.
         _proceso.StandardOutput.ReadLine()
 
-        For Each tabla As String In TablasOrigen
+        ' Every source table has the same columns; codigo starts with the table's name.
+        For Each tabla As String In {"Lineas", "Cuentas", "Articulos", "Zonas", "Categorias", "Vendedores", "Listas", "Transportes", "ListasArticulos"}
             Ejecutar("origen", "CREATE TABLE " & tabla & " (id INTEGER PRIMARY KEY, codigo TEXT, precio REAL, id_TipoCuenta INTEGER)")
-        Next
-        For Each tabla As String In TablasOrigen
             If tabla <> "Cuentas" Then
                 Ejecutar("origen", "INSERT INTO " & tabla & " VALUES (1, '" & tabla & "-1', 1.5, NULL), (2, '" & tabla & "-0000000002', 20, NULL)")
             End If
