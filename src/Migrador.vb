@@ -251,10 +251,11 @@ Public Class Migrador
 
         ' The source connection takes its catalog from txtBaseDestino, the box labelled "Base
         ' Origen". The destination catalog comes from txtBaseFinal in GetCadenaFinal.
-        BaseOrigen.ConnectionString = "Data Source=" & Me.txtServidor.Text & _
-                                      ";Initial Catalog=" & Me.txtBaseDestino.Text & _
-                                      ";Integrated Security=False;User Id=" & Me.txtUsuario.Text & _
-                                      "; Password=" & Me.txtClave.Text
+        ' The builder quotes each value, so a ";" or "=" in a box stays part of that value.
+        BaseOrigen.ConnectionString = (New SqlConnectionStringBuilder With {.DataSource = Me.txtServidor.Text, _
+                                      .InitialCatalog = Me.txtBaseDestino.Text, _
+                                      .IntegratedSecurity = False, .UserID = Me.txtUsuario.Text, _
+                                      .Password = Me.txtClave.Text}).ConnectionString
 
         Try
             BaseOrigen.Open()
@@ -271,10 +272,10 @@ Public Class Migrador
     ''' </summary>
     Private Function GetCadenaFinal() As String
 
-        Return "Data Source=" & Me.txtServidor.Text & _
-                                     ";Initial Catalog=" & Me.txtBaseFinal.Text & _
-                                     ";Integrated Security=False;User Id=" & Me.txtUsuario.Text & _
-                                     "; Password=" & Me.txtClave.Text
+        Return (New SqlConnectionStringBuilder With {.DataSource = Me.txtServidor.Text, _
+                                     .InitialCatalog = Me.txtBaseFinal.Text, _
+                                     .IntegratedSecurity = False, .UserID = Me.txtUsuario.Text, _
+                                     .Password = Me.txtClave.Text}).ConnectionString
 
     End Function
 

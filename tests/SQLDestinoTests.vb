@@ -48,6 +48,12 @@ Public Class SQLDestinoTests
                 Next
                 Assert.Equal(origen.Rows.Count, form.pgb.Value)
             Next
+            ' A ";" in the password stays part of it.
+            CrearDestino("clave")
+            form.txtClave.Text = "cla;ve"
+            form.txtBaseFinal.Text = "clave"
+            form.MigrarCategorias()
+            Assert.Equal(2, Leer("clave", "Categorias").Rows.Count)
         Finally
             form.Close()
         End Try
