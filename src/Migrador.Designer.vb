@@ -123,8 +123,8 @@ Partial Class Migrador
         Me.lblUsuario = New System.Windows.Forms.Label()
         Me.txtServidor = New System.Windows.Forms.TextBox()
         Me.lblServidor = New System.Windows.Forms.Label()
-        Me.txtBaseDestino = New System.Windows.Forms.TextBox()
-        Me.lblBaseDestino = New System.Windows.Forms.Label()
+        Me.txtBaseOrigen = New System.Windows.Forms.TextBox()
+        Me.lblBaseOrigen = New System.Windows.Forms.Label()
         Me.btnCargarInfo = New System.Windows.Forms.Button()
         Me.btnMigrarDatos = New System.Windows.Forms.Button()
         Me.tbpPrecios = New System.Windows.Forms.TabPage()
@@ -1004,27 +1004,27 @@ Partial Class Migrador
         Me.lblServidor.TabIndex = 15
         Me.lblServidor.Text = "Servidor :"
         '
-        'txtBaseDestino
+        'txtBaseOrigen
         '
-        Me.txtBaseDestino.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtBaseDestino.Location = New System.Drawing.Point(406, 25)
-        Me.txtBaseDestino.Name = "txtBaseDestino"
-        Me.txtBaseDestino.Size = New System.Drawing.Size(191, 22)
-        Me.txtBaseDestino.TabIndex = 18
-        Me.txtBaseDestino.Text = "LiveplanSE"
+        Me.txtBaseOrigen.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtBaseOrigen.Location = New System.Drawing.Point(406, 25)
+        Me.txtBaseOrigen.Name = "txtBaseOrigen"
+        Me.txtBaseOrigen.Size = New System.Drawing.Size(191, 22)
+        Me.txtBaseOrigen.TabIndex = 18
+        Me.txtBaseOrigen.Text = "LiveplanSE"
         '
-        'lblBaseDestino
+        'lblBaseOrigen
         '
-        Me.lblBaseDestino.BackColor = System.Drawing.SystemColors.Control
-        Me.lblBaseDestino.Cursor = System.Windows.Forms.Cursors.Default
-        Me.lblBaseDestino.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblBaseDestino.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lblBaseDestino.Location = New System.Drawing.Point(301, 27)
-        Me.lblBaseDestino.Name = "lblBaseDestino"
-        Me.lblBaseDestino.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.lblBaseDestino.Size = New System.Drawing.Size(54, 19)
-        Me.lblBaseDestino.TabIndex = 17
-        Me.lblBaseDestino.Text = "Base Origen:"
+        Me.lblBaseOrigen.BackColor = System.Drawing.SystemColors.Control
+        Me.lblBaseOrigen.Cursor = System.Windows.Forms.Cursors.Default
+        Me.lblBaseOrigen.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblBaseOrigen.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblBaseOrigen.Location = New System.Drawing.Point(301, 27)
+        Me.lblBaseOrigen.Name = "lblBaseOrigen"
+        Me.lblBaseOrigen.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lblBaseOrigen.Size = New System.Drawing.Size(54, 19)
+        Me.lblBaseOrigen.TabIndex = 17
+        Me.lblBaseOrigen.Text = "Base Origen:"
         '
         'btnCargarInfo
         '
@@ -1113,8 +1113,8 @@ Partial Class Migrador
         Me.Controls.Add(Me.lblUsuario)
         Me.Controls.Add(Me.txtServidor)
         Me.Controls.Add(Me.lblServidor)
-        Me.Controls.Add(Me.txtBaseDestino)
-        Me.Controls.Add(Me.lblBaseDestino)
+        Me.Controls.Add(Me.txtBaseOrigen)
+        Me.Controls.Add(Me.lblBaseOrigen)
         Me.Controls.Add(Me.btnCargarInfo)
         Me.Controls.Add(Me.btnMigrarDatos)
         Me.Controls.Add(Me.pgb)
@@ -1312,8 +1312,8 @@ Partial Class Migrador
     Public WithEvents lblUsuario As System.Windows.Forms.Label
     Friend WithEvents txtServidor As System.Windows.Forms.TextBox
     Public WithEvents lblServidor As System.Windows.Forms.Label
-    Friend WithEvents txtBaseDestino As System.Windows.Forms.TextBox
-    Public WithEvents lblBaseDestino As System.Windows.Forms.Label
+    Friend WithEvents txtBaseOrigen As System.Windows.Forms.TextBox
+    Public WithEvents lblBaseOrigen As System.Windows.Forms.Label
     Friend WithEvents tbpListasDePrecios As System.Windows.Forms.TabPage
     Protected Friend WithEvents StatusStrip3 As System.Windows.Forms.StatusStrip
     Protected Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel

@@ -221,7 +221,7 @@ Public Class Migrador
         ' The source database name is wrapped in brackets, and any "]" is doubled, so the name
         ' cannot end the identifier early. Tabla and tipo are concatenated as given, so callers
         ' pass only fixed table names and integers.
-        Dim baseOrigenSegura As String = "[" & Me.txtBaseDestino.Text.Replace("]", "]]") & "]"
+        Dim baseOrigenSegura As String = "[" & Me.txtBaseOrigen.Text.Replace("]", "]]") & "]"
 
         ' A tipo of 0 reads the whole table. Any other value filters rows by id_TipoCuenta.
         If tipo = 0 Then
@@ -249,11 +249,10 @@ Public Class Migrador
         ' is closed before the new one is built.
         If BaseOrigen.State <> ConnectionState.Closed Then BaseOrigen.Close()
 
-        ' The source connection takes its catalog from txtBaseDestino, the box labelled "Base
-        ' Origen". The destination catalog comes from txtBaseFinal in GetCadenaFinal.
+        ' The destination catalog comes from txtBaseFinal in GetCadenaFinal.
         ' The builder quotes each value, so a ";" or "=" in a box stays part of that value.
         BaseOrigen.ConnectionString = (New SqlConnectionStringBuilder With {.DataSource = Me.txtServidor.Text, _
-                                      .InitialCatalog = Me.txtBaseDestino.Text, _
+                                      .InitialCatalog = Me.txtBaseOrigen.Text, _
                                       .IntegratedSecurity = False, .UserID = Me.txtUsuario.Text, _
                                       .Password = Me.txtClave.Text}).ConnectionString
 

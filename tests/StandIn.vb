@@ -61,7 +61,7 @@ Public Class StandIn
     Public Function Consultar() As Migrador
         Dim form As Migrador = StartTests.MainForm()
         form.txtServidor.Text = "127.0.0.1," & Puerto
-        form.txtBaseDestino.Text = "origen"
+        form.txtBaseOrigen.Text = "origen"
         form.btnCargarInfo.PerformClick()
         Return form
     End Function
