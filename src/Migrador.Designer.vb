@@ -51,21 +51,21 @@ Partial Class Migrador
         Me.dgvProveedores = New System.Windows.Forms.DataGridView()
         Me.tbpZonas = New System.Windows.Forms.TabPage()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
-        Me.tssInfoSubRubros = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.tssInfoZonas = New System.Windows.Forms.ToolStripStatusLabel()
         Me.ToolStripProgressBar1 = New System.Windows.Forms.ToolStripProgressBar()
-        Me.tssRegistrosSubRubros = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.tssRegistrosZonas = New System.Windows.Forms.ToolStripStatusLabel()
         Me.dgvZonasGeograficas = New System.Windows.Forms.DataGridView()
         Me.tbpCategorias = New System.Windows.Forms.TabPage()
-        Me.stsEstadoMarcas = New System.Windows.Forms.StatusStrip()
-        Me.tssInfoMarcas = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.tspBarraMarcas = New System.Windows.Forms.ToolStripProgressBar()
-        Me.tssRegistrosMarcas = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.stsEstadoCategorias = New System.Windows.Forms.StatusStrip()
+        Me.tssInfoCategorias = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.tspBarraCategorias = New System.Windows.Forms.ToolStripProgressBar()
+        Me.tssRegistrosCategorias = New System.Windows.Forms.ToolStripStatusLabel()
         Me.dgvCategorias = New System.Windows.Forms.DataGridView()
         Me.tbpVendedores = New System.Windows.Forms.TabPage()
-        Me.stsEstadoLocalidades = New System.Windows.Forms.StatusStrip()
-        Me.tssInfoLocalidades = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.tspBarraLocalidades = New System.Windows.Forms.ToolStripProgressBar()
-        Me.tssRegistrosLocalidades = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.stsEstadoVendedores = New System.Windows.Forms.StatusStrip()
+        Me.tssInfoVendedores = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.tspBarraVendedores = New System.Windows.Forms.ToolStripProgressBar()
+        Me.tssRegistrosVendedores = New System.Windows.Forms.ToolStripStatusLabel()
         Me.dgvVendedores = New System.Windows.Forms.DataGridView()
         Me.tbpTransportes = New System.Windows.Forms.TabPage()
         Me.stsEstadoTransportistas = New System.Windows.Forms.StatusStrip()
@@ -150,10 +150,10 @@ Partial Class Migrador
         Me.StatusStrip1.SuspendLayout()
         CType(Me.dgvZonasGeograficas, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.tbpCategorias.SuspendLayout()
-        Me.stsEstadoMarcas.SuspendLayout()
+        Me.stsEstadoCategorias.SuspendLayout()
         CType(Me.dgvCategorias, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.tbpVendedores.SuspendLayout()
-        Me.stsEstadoLocalidades.SuspendLayout()
+        Me.stsEstadoVendedores.SuspendLayout()
         CType(Me.dgvVendedores, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.tbpTransportes.SuspendLayout()
         Me.stsEstadoTransportistas.SuspendLayout()
@@ -412,18 +412,18 @@ Partial Class Migrador
         '
         'StatusStrip1
         '
-        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tssInfoSubRubros, Me.ToolStripProgressBar1, Me.tssRegistrosSubRubros})
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tssInfoZonas, Me.ToolStripProgressBar1, Me.tssRegistrosZonas})
         Me.StatusStrip1.Location = New System.Drawing.Point(0, 354)
         Me.StatusStrip1.Name = "StatusStrip1"
         Me.StatusStrip1.Size = New System.Drawing.Size(822, 22)
         Me.StatusStrip1.TabIndex = 12
         Me.StatusStrip1.Text = "statusStrip1"
         '
-        'tssInfoSubRubros
+        'tssInfoZonas
         '
-        Me.tssInfoSubRubros.Name = "tssInfoSubRubros"
-        Me.tssInfoSubRubros.Size = New System.Drawing.Size(743, 17)
-        Me.tssInfoSubRubros.Spring = True
+        Me.tssInfoZonas.Name = "tssInfoZonas"
+        Me.tssInfoZonas.Size = New System.Drawing.Size(743, 17)
+        Me.tssInfoZonas.Spring = True
         '
         'ToolStripProgressBar1
         '
@@ -432,11 +432,11 @@ Partial Class Migrador
         Me.ToolStripProgressBar1.Style = System.Windows.Forms.ProgressBarStyle.Continuous
         Me.ToolStripProgressBar1.Visible = False
         '
-        'tssRegistrosSubRubros
+        'tssRegistrosZonas
         '
-        Me.tssRegistrosSubRubros.Name = "tssRegistrosSubRubros"
-        Me.tssRegistrosSubRubros.Size = New System.Drawing.Size(64, 17)
-        Me.tssRegistrosSubRubros.Text = "0 Registros"
+        Me.tssRegistrosZonas.Name = "tssRegistrosZonas"
+        Me.tssRegistrosZonas.Size = New System.Drawing.Size(64, 17)
+        Me.tssRegistrosZonas.Text = "0 Registros"
         '
         'dgvZonasGeograficas
         '
@@ -449,7 +449,7 @@ Partial Class Migrador
         '
         'tbpCategorias
         '
-        Me.tbpCategorias.Controls.Add(Me.stsEstadoMarcas)
+        Me.tbpCategorias.Controls.Add(Me.stsEstadoCategorias)
         Me.tbpCategorias.Controls.Add(Me.dgvCategorias)
         Me.tbpCategorias.Location = New System.Drawing.Point(4, 22)
         Me.tbpCategorias.Name = "tbpCategorias"
@@ -458,33 +458,33 @@ Partial Class Migrador
         Me.tbpCategorias.Text = "Categorias Clientes"
         Me.tbpCategorias.UseVisualStyleBackColor = True
         '
-        'stsEstadoMarcas
+        'stsEstadoCategorias
         '
-        Me.stsEstadoMarcas.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tssInfoMarcas, Me.tspBarraMarcas, Me.tssRegistrosMarcas})
-        Me.stsEstadoMarcas.Location = New System.Drawing.Point(0, 354)
-        Me.stsEstadoMarcas.Name = "stsEstadoMarcas"
-        Me.stsEstadoMarcas.Size = New System.Drawing.Size(822, 22)
-        Me.stsEstadoMarcas.TabIndex = 10
-        Me.stsEstadoMarcas.Text = "statusStrip1"
+        Me.stsEstadoCategorias.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tssInfoCategorias, Me.tspBarraCategorias, Me.tssRegistrosCategorias})
+        Me.stsEstadoCategorias.Location = New System.Drawing.Point(0, 354)
+        Me.stsEstadoCategorias.Name = "stsEstadoCategorias"
+        Me.stsEstadoCategorias.Size = New System.Drawing.Size(822, 22)
+        Me.stsEstadoCategorias.TabIndex = 10
+        Me.stsEstadoCategorias.Text = "statusStrip1"
         '
-        'tssInfoMarcas
+        'tssInfoCategorias
         '
-        Me.tssInfoMarcas.Name = "tssInfoMarcas"
-        Me.tssInfoMarcas.Size = New System.Drawing.Size(743, 17)
-        Me.tssInfoMarcas.Spring = True
+        Me.tssInfoCategorias.Name = "tssInfoCategorias"
+        Me.tssInfoCategorias.Size = New System.Drawing.Size(743, 17)
+        Me.tssInfoCategorias.Spring = True
         '
-        'tspBarraMarcas
+        'tspBarraCategorias
         '
-        Me.tspBarraMarcas.Name = "tspBarraMarcas"
-        Me.tspBarraMarcas.Size = New System.Drawing.Size(100, 16)
-        Me.tspBarraMarcas.Style = System.Windows.Forms.ProgressBarStyle.Continuous
-        Me.tspBarraMarcas.Visible = False
+        Me.tspBarraCategorias.Name = "tspBarraCategorias"
+        Me.tspBarraCategorias.Size = New System.Drawing.Size(100, 16)
+        Me.tspBarraCategorias.Style = System.Windows.Forms.ProgressBarStyle.Continuous
+        Me.tspBarraCategorias.Visible = False
         '
-        'tssRegistrosMarcas
+        'tssRegistrosCategorias
         '
-        Me.tssRegistrosMarcas.Name = "tssRegistrosMarcas"
-        Me.tssRegistrosMarcas.Size = New System.Drawing.Size(64, 17)
-        Me.tssRegistrosMarcas.Text = "0 Registros"
+        Me.tssRegistrosCategorias.Name = "tssRegistrosCategorias"
+        Me.tssRegistrosCategorias.Size = New System.Drawing.Size(64, 17)
+        Me.tssRegistrosCategorias.Text = "0 Registros"
         '
         'dgvCategorias
         '
@@ -498,7 +498,7 @@ Partial Class Migrador
         '
         'tbpVendedores
         '
-        Me.tbpVendedores.Controls.Add(Me.stsEstadoLocalidades)
+        Me.tbpVendedores.Controls.Add(Me.stsEstadoVendedores)
         Me.tbpVendedores.Controls.Add(Me.dgvVendedores)
         Me.tbpVendedores.Location = New System.Drawing.Point(4, 22)
         Me.tbpVendedores.Name = "tbpVendedores"
@@ -507,33 +507,33 @@ Partial Class Migrador
         Me.tbpVendedores.Text = "Vendedores"
         Me.tbpVendedores.UseVisualStyleBackColor = True
         '
-        'stsEstadoLocalidades
+        'stsEstadoVendedores
         '
-        Me.stsEstadoLocalidades.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tssInfoLocalidades, Me.tspBarraLocalidades, Me.tssRegistrosLocalidades})
-        Me.stsEstadoLocalidades.Location = New System.Drawing.Point(0, 354)
-        Me.stsEstadoLocalidades.Name = "stsEstadoLocalidades"
-        Me.stsEstadoLocalidades.Size = New System.Drawing.Size(822, 22)
-        Me.stsEstadoLocalidades.TabIndex = 10
-        Me.stsEstadoLocalidades.Text = "statusStrip1"
+        Me.stsEstadoVendedores.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tssInfoVendedores, Me.tspBarraVendedores, Me.tssRegistrosVendedores})
+        Me.stsEstadoVendedores.Location = New System.Drawing.Point(0, 354)
+        Me.stsEstadoVendedores.Name = "stsEstadoVendedores"
+        Me.stsEstadoVendedores.Size = New System.Drawing.Size(822, 22)
+        Me.stsEstadoVendedores.TabIndex = 10
+        Me.stsEstadoVendedores.Text = "statusStrip1"
         '
-        'tssInfoLocalidades
+        'tssInfoVendedores
         '
-        Me.tssInfoLocalidades.Name = "tssInfoLocalidades"
-        Me.tssInfoLocalidades.Size = New System.Drawing.Size(743, 17)
-        Me.tssInfoLocalidades.Spring = True
+        Me.tssInfoVendedores.Name = "tssInfoVendedores"
+        Me.tssInfoVendedores.Size = New System.Drawing.Size(743, 17)
+        Me.tssInfoVendedores.Spring = True
         '
-        'tspBarraLocalidades
+        'tspBarraVendedores
         '
-        Me.tspBarraLocalidades.Name = "tspBarraLocalidades"
-        Me.tspBarraLocalidades.Size = New System.Drawing.Size(100, 16)
-        Me.tspBarraLocalidades.Style = System.Windows.Forms.ProgressBarStyle.Continuous
-        Me.tspBarraLocalidades.Visible = False
+        Me.tspBarraVendedores.Name = "tspBarraVendedores"
+        Me.tspBarraVendedores.Size = New System.Drawing.Size(100, 16)
+        Me.tspBarraVendedores.Style = System.Windows.Forms.ProgressBarStyle.Continuous
+        Me.tspBarraVendedores.Visible = False
         '
-        'tssRegistrosLocalidades
+        'tssRegistrosVendedores
         '
-        Me.tssRegistrosLocalidades.Name = "tssRegistrosLocalidades"
-        Me.tssRegistrosLocalidades.Size = New System.Drawing.Size(64, 17)
-        Me.tssRegistrosLocalidades.Text = "0 Registros"
+        Me.tssRegistrosVendedores.Name = "tssRegistrosVendedores"
+        Me.tssRegistrosVendedores.Size = New System.Drawing.Size(64, 17)
+        Me.tssRegistrosVendedores.Text = "0 Registros"
         '
         'dgvVendedores
         '
@@ -1151,13 +1151,13 @@ Partial Class Migrador
         CType(Me.dgvZonasGeograficas, System.ComponentModel.ISupportInitialize).EndInit()
         Me.tbpCategorias.ResumeLayout(False)
         Me.tbpCategorias.PerformLayout()
-        Me.stsEstadoMarcas.ResumeLayout(False)
-        Me.stsEstadoMarcas.PerformLayout()
+        Me.stsEstadoCategorias.ResumeLayout(False)
+        Me.stsEstadoCategorias.PerformLayout()
         CType(Me.dgvCategorias, System.ComponentModel.ISupportInitialize).EndInit()
         Me.tbpVendedores.ResumeLayout(False)
         Me.tbpVendedores.PerformLayout()
-        Me.stsEstadoLocalidades.ResumeLayout(False)
-        Me.stsEstadoLocalidades.PerformLayout()
+        Me.stsEstadoVendedores.ResumeLayout(False)
+        Me.stsEstadoVendedores.PerformLayout()
         CType(Me.dgvVendedores, System.ComponentModel.ISupportInitialize).EndInit()
         Me.tbpTransportes.ResumeLayout(False)
         Me.tbpTransportes.PerformLayout()
@@ -1267,18 +1267,18 @@ Partial Class Migrador
     Friend WithEvents dgvClientes As System.Windows.Forms.DataGridView
     Friend WithEvents dgvProveedores As System.Windows.Forms.DataGridView
     Friend WithEvents dgvTransportes As System.Windows.Forms.DataGridView
-    Protected Friend WithEvents stsEstadoMarcas As System.Windows.Forms.StatusStrip
-    Protected Friend WithEvents tssInfoMarcas As System.Windows.Forms.ToolStripStatusLabel
-    Protected Friend WithEvents tspBarraMarcas As System.Windows.Forms.ToolStripProgressBar
-    Protected WithEvents tssRegistrosMarcas As System.Windows.Forms.ToolStripStatusLabel
+    Protected Friend WithEvents stsEstadoCategorias As System.Windows.Forms.StatusStrip
+    Protected Friend WithEvents tssInfoCategorias As System.Windows.Forms.ToolStripStatusLabel
+    Protected Friend WithEvents tspBarraCategorias As System.Windows.Forms.ToolStripProgressBar
+    Protected WithEvents tssRegistrosCategorias As System.Windows.Forms.ToolStripStatusLabel
     Protected Friend WithEvents stsEstadoRubros As System.Windows.Forms.StatusStrip
     Protected Friend WithEvents tssInfoRubros As System.Windows.Forms.ToolStripStatusLabel
     Protected Friend WithEvents tspBarraRubros As System.Windows.Forms.ToolStripProgressBar
     Protected WithEvents tssRegistrosRubros As System.Windows.Forms.ToolStripStatusLabel
-    Protected Friend WithEvents stsEstadoLocalidades As System.Windows.Forms.StatusStrip
-    Protected Friend WithEvents tssInfoLocalidades As System.Windows.Forms.ToolStripStatusLabel
-    Protected Friend WithEvents tspBarraLocalidades As System.Windows.Forms.ToolStripProgressBar
-    Protected WithEvents tssRegistrosLocalidades As System.Windows.Forms.ToolStripStatusLabel
+    Protected Friend WithEvents stsEstadoVendedores As System.Windows.Forms.StatusStrip
+    Protected Friend WithEvents tssInfoVendedores As System.Windows.Forms.ToolStripStatusLabel
+    Protected Friend WithEvents tspBarraVendedores As System.Windows.Forms.ToolStripProgressBar
+    Protected WithEvents tssRegistrosVendedores As System.Windows.Forms.ToolStripStatusLabel
     Protected Friend WithEvents stsEstadoClientes As System.Windows.Forms.StatusStrip
     Protected Friend WithEvents tssInfoClientes As System.Windows.Forms.ToolStripStatusLabel
     Protected Friend WithEvents tspBarraClientes As System.Windows.Forms.ToolStripProgressBar
@@ -1293,9 +1293,9 @@ Partial Class Migrador
     Protected WithEvents tssRegistrosTransportes As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents tbpZonas As System.Windows.Forms.TabPage
     Protected Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
-    Protected Friend WithEvents tssInfoSubRubros As System.Windows.Forms.ToolStripStatusLabel
+    Protected Friend WithEvents tssInfoZonas As System.Windows.Forms.ToolStripStatusLabel
     Protected Friend WithEvents ToolStripProgressBar1 As System.Windows.Forms.ToolStripProgressBar
-    Protected WithEvents tssRegistrosSubRubros As System.Windows.Forms.ToolStripStatusLabel
+    Protected WithEvents tssRegistrosZonas As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents dgvZonasGeograficas As System.Windows.Forms.DataGridView
     Friend WithEvents tbpDescuentosRecargos As System.Windows.Forms.TabPage
     Protected Friend WithEvents StatusStrip2 As System.Windows.Forms.StatusStrip

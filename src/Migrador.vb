@@ -129,11 +129,11 @@ Public Class Migrador
             Me.dgvTransportes.DataSource = SelectTabla("Transportes", 0)
             Me.dgvPrecios.DataSource = SelectTabla("ListasArticulos", 0)
 
-            Me.tssRegistrosMarcas.Text = (Me.dgvCategorias.RowCount - 1).ToString + " Registros"
+            Me.tssRegistrosCategorias.Text = (Me.dgvCategorias.RowCount - 1).ToString + " Registros"
             Me.tssRegistrosRubros.Text = (Me.dgvRubros.RowCount - 1).ToString + " Registros"
-            Me.tssRegistrosSubRubros.Text = (Me.dgvZonasGeograficas.RowCount - 1).ToString + " Registros"
+            Me.tssRegistrosZonas.Text = (Me.dgvZonasGeograficas.RowCount - 1).ToString + " Registros"
             Me.tssRegistrosProductos.Text = (Me.dgvProductos.RowCount - 1).ToString + " Registros"
-            Me.tssRegistrosLocalidades.Text = (Me.dgvVendedores.RowCount - 1).ToString + " Registros"
+            Me.tssRegistrosVendedores.Text = (Me.dgvVendedores.RowCount - 1).ToString + " Registros"
             Me.tssRegistrosClientes.Text = (Me.dgvClientes.RowCount - 1).ToString + " Registros"
             Me.tssRegistrosProveedores.Text = (Me.dgvProveedores.RowCount - 1).ToString + " Registros"
             Me.tssRegistrosTransportes.Text = (Me.dgvTransportes.RowCount - 1).ToString + " Registros"

@@ -14,9 +14,9 @@ Public Class ConsultarTests
             Dim grillas As New Dictionary(Of String, Tuple(Of DataGridView, String)) From {
                 {"Lineas", Tuple.Create(form.dgvRubros, "tssRegistrosRubros")},
                 {"Articulos", Tuple.Create(form.dgvProductos, "tssRegistrosProductos")},
-                {"Zonas", Tuple.Create(form.dgvZonasGeograficas, "tssRegistrosSubRubros")},
-                {"Categorias", Tuple.Create(form.dgvCategorias, "tssRegistrosMarcas")},
-                {"Vendedores", Tuple.Create(form.dgvVendedores, "tssRegistrosLocalidades")},
+                {"Zonas", Tuple.Create(form.dgvZonasGeograficas, "tssRegistrosZonas")},
+                {"Categorias", Tuple.Create(form.dgvCategorias, "tssRegistrosCategorias")},
+                {"Vendedores", Tuple.Create(form.dgvVendedores, "tssRegistrosVendedores")},
                 {"Listas", Tuple.Create(form.dgvListasDePrecios, "tssListaDePrecios")},
                 {"Transportes", Tuple.Create(form.dgvTransportes, "tssRegistrosTransportes")},
                 {"ListasArticulos", Tuple.Create(form.dgvPrecios, "tssPrecios")},
