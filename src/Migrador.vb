@@ -1,7 +1,6 @@
 Imports System.Data.Odbc
 Imports System.Globalization
 Imports System.Threading
-Imports System.Text
 Imports System.Data.SqlClient
 
 Public Class Migrador
@@ -214,7 +213,6 @@ Public Class Migrador
         Dim da As SqlDataAdapter
         Dim dt As DataTable
         Dim sql As String
-        Dim OrderBy As New StringBuilder("")
 
         da = New SqlDataAdapter
 
@@ -232,7 +230,6 @@ Public Class Migrador
 
         End If
 
-        dt = Nothing
         dt = New DataTable()
 
         ' This reuses the shared ComaSQL command on BaseOrigen, which AbrirCnxOrigen must have
